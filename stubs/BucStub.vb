@@ -67,7 +67,8 @@ Module BucStub
         Dim fanLife As Byte = If(FanMinutes > FanLifeLimit, 1, 0)
         Select Case f(1)
             Case &H10
-                r(1) = CByte(Power() >> 8) : r(2) = CByte(Power() And 255)
+                Dim p As Integer = Power()
+                r(1) = CByte(p >> 8) : r(2) = CByte(p And 255)
                 r(3) = CByte(Temp And 255)
                 r(4) = CByte(hot Or If(Transmit, 8, 0) Or &H90)
                 r(5) = &H10
@@ -77,7 +78,7 @@ Module BucStub
                 Address = DecAddress(f(2))
             Case &H14, &H15
                 If f(1) = &H14 Then Array.Copy(f, 3, Att, 0, 3)
-                r(1) = f(2) : Array.Copy(Att, 0, r, 2, 3) : r(5) = 0
+                r(1) = f(2) : Array.Copy(Att, 0, r, 2, 3)
             Case &H16
                 FanMinutes = 0
             Case &H17
