@@ -151,9 +151,10 @@ Public Class Form2
             GoTo SendOrder
         End If
 
-        ' Accepts 0 to 31.5 in steps of 0.5. 12.5 passes, while 12.3 and 32 are rejected. Half
-        ' steps are exact in Single, so the Mod test is not upset by rounding.
-        If CSng(dtAtt.Text) > 31.5 Or CSng(dtAtt.Text) < 0 Then
+        ' Accepts 0 to 31.5 in steps of 0.5. 12.5 passes, while 12.3, 32 and text that is not a
+        ' number are rejected. Half steps are exact in Single, so the Mod test is not upset by
+        ' rounding.
+        If Not IsNumeric(dtAtt.Text) OrElse (CSng(dtAtt.Text) > 31.5 Or CSng(dtAtt.Text) < 0) Then
             MsgBox("Specified value is out of range")
             Exit Sub
         End If

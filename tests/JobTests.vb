@@ -88,6 +88,9 @@ Public Class JobTests
                       Assert.Equal("01 14 01 00 00 00", F2.TextBoxSnd.Text)
                       F2.Button6.PerformClick()
                       Assert.Equal("0", F2.dtAtt.Text)
+                      F2.dtAtt.Text = "abc"
+                      Assert.Equal(1, Boxes(AddressOf F2.Button5.PerformClick))
+                      Assert.Equal("01 15 01 00 00 00", F2.TextBoxSnd.Text)
                   End Sub)
     End Sub
 

@@ -51,6 +51,21 @@ Module Ui
         End While
     End Sub
 
+    ' Runs a, closing each message box that it shows; returns how many it showed.
+    Function Boxes(ByVal a As Action) As Integer
+        Dim count As Integer
+        Using t As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().ToArray()
+                                       If f IsNot F1() AndAlso f IsNot F2() Then f.Close() : count += 1
+                                   Next
+                               End Sub
+            t.Start()
+            a()
+        End Using
+        Return count
+    End Function
+
     ' As a user: Form1 -> port -> Connect. True when Form2 opened.
     Function Connect(ByVal port As String, Optional ByVal rs485 As Boolean = False) As Boolean
         F1.Show()
