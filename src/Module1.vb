@@ -306,10 +306,10 @@ jerr:
 
             If Form2.Rpt.Checked = True Then
                 Dim tmp2, tmp As String
-                tmp = Form2.Dat01.Text & "," & Form2.Dat02.Text & "," & Form2.Dat03.Text & "," & Form2.Dat04.Text & "," & Form2.Dat05.Text & "," & Form2.Dat06.Text & "," & Form2.Dat07.Text & "," & Form2.Dat08.Text & "," & Form2.Dat09.Text & "," & Format(Now, "MM/d/yyyy") & "," & Format(Now, "hh:mm:ss")
-                ' Only the seven raw reply bytes, plus date and time, are appended to the log.
+                tmp = Form2.Dat01.Text & "," & Form2.Dat02.Text & "," & Form2.Dat03.Text & "," & Form2.Dat04.Text & "," & Form2.Dat05.Text & "," & Form2.Dat06.Text & "," & Form2.Dat07.Text & "," & Form2.Dat08.Text & "," & Form2.Dat09.Text & "," & Format(Now, "MM/d/yyyy") & "," & Format(Now, "HH:mm:ss")
+                ' The decoded fields, plus date and time, are appended under StartLog's header.
                 tmp2 = Resp(0) & "," & Resp(1) & "," & Resp(2) & "," & Resp(3) & "," & Resp(4) & "," & Resp(5) & "," & Resp(6) & "," & Format(Now, "MM/d/yyyy") & "," & Format(Now, "hh:mm:ss")
-                WriteLog(tmp2 & vbCrLf)
+                WriteLog(tmp & vbCrLf)
 
             End If
             Dim iStart As Integer = 1

@@ -126,7 +126,8 @@ Public Class JobTests
         Dim lines() As String = IO.File.ReadAllLines(log)
         Dim header As Integer = Array.FindIndex(lines, Function(l) l.StartsWith("Addr,Power"))
         Assert.InRange(lines.Length - header - 1, 2, 4)
-        Assert.All(lines.Skip(header + 1), Sub(l) Assert.StartsWith("16,0,0,246,144,16,166,", l))
+        Assert.All(lines.Skip(header), Sub(l) Assert.Equal(11, l.Split(","c).Length))
+        Assert.All(lines.Skip(header + 1), Sub(l) Assert.StartsWith("01,0,-10,Normal,Normal,Normal,Mute On,40W,1,", l))
     End Sub
 
     <Fact>
