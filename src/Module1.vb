@@ -48,8 +48,9 @@ Module Module1
             ' Any failure while building or opening the port jumps past the next assignment, so
             ' DefPort stays False.
             On Error GoTo Err
-            ' Each connect makes a new SerialPort. It also resets BucAdd to 1 and the form's index
-            ' fields.
+            ' Each connect closes the previous SerialPort and makes a new one. It also resets BucAdd
+            ' to 1 and the form's index fields.
+            Form2.SerialPort1.Close()
             Form2.SerialPort1 = New SerialPort()
             Form2.SerialPort1.PortName = Form1.ComboBox1.Text
             Form2.SerialPort1.BaudRate = 9600

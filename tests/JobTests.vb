@@ -19,6 +19,9 @@ Public Class JobTests
                       Assert.Equal("Transmit Off", F2.Button18.Text)
                       Assert.Equal("Get Address", F2.Button13.Text)
                       Assert.False(F2.Button7.Visible)
+                      Dim first As SerialPort = F2.SerialPort1
+                      Assert.True(Connect(Port))
+                      Assert.False(first.IsOpen)
                   End Sub)
     End Sub
 
