@@ -28,6 +28,10 @@ Public Class Form2
         Else
         End If
     End Sub
+    Private Sub Form2_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        ' Repeat pauses while Exit hides the form and goes on when a connect shows it again.
+        Timer1.Enabled = Visible And Rpt.Checked
+    End Sub
     Private Sub Form2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus
         TextBoxSnd.Text = ""
         TextBoxResp.Text = ""
