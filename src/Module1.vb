@@ -1,6 +1,4 @@
 Imports System.IO.Ports
-Imports System.Drawing.Icon
-Imports System.Object
 Imports Microsoft.VisualBasic.FileIO
 
 Module Module1
