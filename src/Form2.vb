@@ -138,7 +138,6 @@ Public Class Form2
         End If
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim sd As String = Cmnd(3)
         Dim txt As String
         txt = "This command is not applicable"
         Dim mresult As MsgBoxResult = MsgBox(txt, MsgBoxStyle.OkCancel)
@@ -307,7 +306,6 @@ SendOrder:
         End If
     End Sub
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        Dim sd As String = Cmnd(13)
         Dim txt As String
         txt = "This command is not applicable"
         Dim mresult As MsgBoxResult = MsgBox(txt, MsgBoxStyle.OkCancel)
@@ -332,7 +330,6 @@ SendOrder:
         End If
     End Sub
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Dim sd As String = Cmnd(15)
         Dim txt As String
         txt = "This command is not applicable"
         Dim mresult As MsgBoxResult = MsgBox(txt, MsgBoxStyle.OkCancel)

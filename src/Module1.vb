@@ -148,8 +148,6 @@ jerr:
 
     Public Function SendCom(ByVal Comnd As String, Optional ByVal Id As Boolean = True) As Boolean
         If Not Form2.SerialPort1.IsOpen Then Form2.SerialPort1.Open()
-        Dim nRead As Integer = Form2.SerialPort1.BytesToRead
-        nRead = Form2.SerialPort1.BytesToRead
         Dim bCmd(), sCmd() As Byte
         Dim i As Integer = 0
 
@@ -304,10 +302,9 @@ jerr:
             End Select
 
             If Form2.Rpt.Checked = True Then
-                Dim tmp2, tmp As String
+                Dim tmp As String
                 tmp = Form2.Dat01.Text & "," & Form2.Dat02.Text & "," & Form2.Dat03.Text & "," & Form2.Dat04.Text & "," & Form2.Dat05.Text & "," & Form2.Dat06.Text & "," & Form2.Dat07.Text & "," & Form2.Dat08.Text & "," & Form2.Dat09.Text & "," & Format(Now, "MM/d/yyyy") & "," & Format(Now, "HH:mm:ss")
                 ' The decoded fields, plus date and time, are appended under StartLog's header.
-                tmp2 = Resp(0) & "," & Resp(1) & "," & Resp(2) & "," & Resp(3) & "," & Resp(4) & "," & Resp(5) & "," & Resp(6) & "," & Format(Now, "MM/d/yyyy") & "," & Format(Now, "hh:mm:ss")
                 WriteLog(tmp & vbCrLf)
 
             End If
@@ -576,13 +573,11 @@ Err:
     End Function
 
     Public Sub WriteLog(ByVal Resp As String)
-        Dim Cfile As String = SpecialDirectories.Desktop
         ' AppendAllText creates Status.csv on the desktop if it is absent and never truncates it.
         System.IO.File.AppendAllText(SpecialDirectories.Desktop & "\Status.csv", Resp)
     End Sub
     Public Sub StartLog()
         Dim tmp As String = "Addr,Power,Tsens,Talarm,LoStat,Chksum,MuteCtr,PowCls,SVer,Date,Time" & vbCrLf
-        Dim Cfile As String = SpecialDirectories.Desktop
         ' Every call appends another header line to the existing file.
         System.IO.File.AppendAllText(SpecialDirectories.Desktop & "\Status.csv", tmp)
     End Sub
