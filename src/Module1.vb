@@ -200,8 +200,8 @@ jerr:
                     Form2.Dat07.Text = DecAlarm((Resp(4) Mod 16 - Resp(4) Mod 8) >> 3, Form2.Dat07, 4)
                     ' The high nibble of byte 4 is the power class. The high nibble of byte 5 goes
                     ' to Dat09.
-                    Form2.Dat08.Text = DecPowClass(Fix(Resp(4) >> 4))
-                    Form2.Dat09.Text = Fix(Resp(5) >> 4)
+                    Form2.Dat08.Text = DecPowClass(Resp(4) >> 4)
+                    Form2.Dat09.Text = Resp(5) >> 4
                     If Resp(4) Mod 16 - Resp(4) Mod 8 = 8 Then 'SW Status
                         Form2.SwLabel.Visible = True
                         Form2.SwLabel.Text = "Transmit On"
