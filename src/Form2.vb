@@ -54,17 +54,17 @@ Public Class Form2
     End Sub
     ''' <summary>
     ''' Returns milliseconds for Timer1. Seconds are clamped to 1..3600, so "0" gives 1000 and
-    ''' "5000" gives 3600000. Because sender is ByRef, a non-numeric Intvl.Text is written back as
+    ''' "5000" gives 3600000. Because strIntvl is ByRef, a non-numeric Intvl.Text is written back as
     ''' "1".
     ''' </summary>
-    Private Function CorrectIntvl(ByRef sender As String) As Integer
+    Private Function CorrectIntvl(ByRef strIntvl As String) As Integer
         '/*** Checks what is in Intvl textbox and assigns anything outside of min and max range to min or max range ***/
         On Error Resume Next
         '/*** Convert value in Interval textbox to integer to change to milliseconds ***/
         Dim sec As Integer
         ' On Error Resume Next turns a failed conversion into a non-zero Err.Number instead of an
         ' exception.
-        sec = CInt(sender)
+        sec = CInt(strIntvl)
         If Err.Number = 0 Then
             If sec <= 1 Then
                 sec = 1
@@ -77,7 +77,7 @@ Public Class Form2
             CorrectIntvl = sec * 1000
         Else
             MsgBox("Correct interval value(sec) from 1 to 3600")
-            sender = "1"
+            strIntvl = "1"
             Return 1000
         End If
     End Function

@@ -572,9 +572,9 @@ Err:
 
     End Function
 
-    Public Sub WriteLog(ByVal Resp As String)
+    Public Sub WriteLog(ByVal strLog As String)
         ' AppendAllText creates Status.csv on the desktop if it is absent and never truncates it.
-        System.IO.File.AppendAllText(SpecialDirectories.Desktop & "\Status.csv", Resp)
+        System.IO.File.AppendAllText(SpecialDirectories.Desktop & "\Status.csv", strLog)
     End Sub
     Public Sub StartLog()
         Dim tmp As String = "Addr,Power,Tsens,Talarm,LoStat,Chksum,MuteCtr,PowCls,SVer,Date,Time" & vbCrLf
